@@ -6,7 +6,11 @@ Public Class fTournamentConverter
     ' ミーティング マッチング表
     Private Sub bConvert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bConvert.Click
         ' Input must run first: it sets r, t and p, which Convert and Output read.
-        tOutput.Text = Output(Convert(Input))
+        Try
+            tOutput.Text = Output(Convert(Input))
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private r, t, p As Integer
@@ -69,7 +73,8 @@ Public Class fTournamentConverter
     End Function
 
     Private Function getSeat(seat As Integer()) As String
-        ' The table is written as its 0-based position within the round.
+        ' The table is written as its 0-based position within the round; a round without the player stays blank.
+        If seat Is Nothing Then Return ""
         getSeat = seat(0).ToString()
         If cSeat.Checked Then
             Dim winds As String() = {"東", "南", "西", "北"}
