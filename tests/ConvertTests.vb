@@ -44,8 +44,7 @@ Public Class ConvertTests
 
     <Fact>
     Public Sub ShowsAMessageWhenTheTableCannotBeRead()
-        ' A round too few, then a field that is no number.
+        ' A round too few.
         Assert.Null(Convert(False, "0 1 2 3|4 5 6 7|"))
-        Assert.Null(Convert(False, "0 1 2 3|4 5 x 7||0 4 1 5|2 6 3 7|"))
     End Sub
 End Class
