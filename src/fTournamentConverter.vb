@@ -23,7 +23,7 @@ Public Class fTournamentConverter
         Dim rounds As New List(Of Integer()())()
         Dim data As List(Of Integer())
         Dim item As String
-        Dim tables As String() = tInput.Text.Trim(vbCr, vbLf, vbCr, vbTab).Split(vbCr)
+        Dim tables As String() = tInput.Text.Trim(vbCr, vbLf, vbTab).Split(vbCr)
 
         For round As Integer = 0 To r - 1
             data = New List(Of Integer())()
